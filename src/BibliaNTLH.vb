@@ -219,9 +219,9 @@ Public Class BibliaNTLH
                 FrmMonitor.ProgressBar1.Value = 1
             End If
             ' This builds the on-screen reference as "book chapter:verse" followed by a line break
-            ' and the second line. Example: book "Salmos", chapter "23" and verse "1" give "Salmos
+            ' and the verse text. Example: book "Salmos", chapter "23" and verse "1" give "Salmos
             ' 23:1".
-            FrmMonitor.Slide.Sombra.Text = txtLivroBibliaNVI.Text & " " & capituloNVI.Text & ":" & VERSESS & vbCrLf & VERSETextBox.Text
+            FrmMonitor.Slide.Sombra.Text = txtLivroBibliaNVI.Text & " " & capituloNVI.Text & ":" & VERSESS & vbCrLf & BIBLETEXTTextBox.Text
         Catch ex As Exception
             ' Any failure in the steps above shows the same generic message. A failed step leaves
             ' the earlier steps already applied.

@@ -303,7 +303,7 @@ Public Class BibliaRA
 
             ' The heading reads book, space, chapter, colon, verse. For example, "Salmos", "23"
             ' and "1" give "Salmos 23:1", followed by a line break and the text.
-            FrmMonitor.Slide.Sombra.Text = txtLivroBibliaNVI.Text & " " & capituloNVI.Text & ":" & livro & vbCrLf & VERSETextBox.Text
+            FrmMonitor.Slide.Sombra.Text = txtLivroBibliaNVI.Text & " " & capituloNVI.Text & ":" & livro & vbCrLf & BIBLETEXTTextBox.Text
         Catch ex As Exception
             ' Any failure while updating the monitor shows this one message, whatever the cause.
             MsgBox("erro")

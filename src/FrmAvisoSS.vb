@@ -52,9 +52,7 @@ Public Class FrmAvisoss
         ' Timer1 starts enabled at the default 100 ms, so the banner moves 50 px per second while
         ' this window is open, even before Apply.
         FrmFundo.lblTEXTO.Left -= 5
-        ' The wrap point uses this window's width, not the label's; the text travels from 1024 to
-        ' -Width before restarting.
-        If FrmFundo.lblTEXTO.Left <= 0 - Me.Width Then
+        If FrmFundo.lblTEXTO.Left <= 0 - FrmFundo.lblTEXTO.Width Then
             FrmFundo.lblTEXTO.Left = 1024
         End If
 

@@ -34,12 +34,13 @@ Partial Public Class FrmMonitor
         End Try
     End Sub
     ''' <summary>
-    ''' Activated fires every time the operator window regains focus, so the slide is shown and
-    ''' maximized again each time.
+    ''' Activated fires every time the operator window regains focus. With a second screen the
+    ''' slide is shown and maximized there again each time; on a single screen it stays a normal
+    ''' window, as Load leaves it.
     ''' </summary>
     Private Sub FrmMonitor_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated
         Try
-            If System.Windows.Forms.Screen.AllScreens.Length < 1 Then
+            If System.Windows.Forms.Screen.AllScreens.Length < 2 Then
                 Slide.WindowState = WindowState.Normal
             Else
                 Slide.Show()
@@ -151,7 +152,7 @@ Partial Public Class FrmMonitor
         ' Any dialog result other than Cancel is taken as a chosen file.
         If OfdTema.ShowDialog <> Windows.Forms.DialogResult.Cancel Then
             PicTemaCulto1.ImageLocation = OfdTema.FileName
-            PicTemaCulto1.ImageLocation = OfdTema.FileName
+            Tm1.Text = OfdTema.FileName
         End If
     End Sub
     'Tema Cultos

@@ -511,7 +511,7 @@ Partial Public Class FrmMonitor
     ''' <summary>
     ''' Silver marks the active alignment button and DimGray the inactive one.
     ''' </summary>
-    Private Sub AlinharE_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox1.Click
+    Private Sub AlinharE_Click(sender As System.Object, e As System.EventArgs) Handles AlinharE.Click
         Slide.Sombra.TextAlignment = System.Windows.TextAlignment.Left
         AlinharC.BackColor = Color.DimGray
         AlinharE.BackColor = Color.Silver

@@ -446,8 +446,8 @@ Partial Public Class FrmMonitor
     End Sub
 
     ''' <summary>
-    ''' Each Timer2 tick advances ProgressBar1 by one and steps the opacity down: full at 6, 0.7 at
-    ''' 12, 0.5 at 18, 0.3 at 21, 0.2 at 23 and 0 at 25. Values in between keep the last opacity
+    ''' Each Timer2 tick advances ProgressBar1 by one and steps the opacity down: full at 6, 0.9 at
+    ''' 9, 0.7 at 12, 0.5 at 18, 0.3 at 21, 0.2 at 23 and 0 at 25. Values in between keep the last opacity
     ''' set.
     ''' </summary>
     Private Sub fade_out(sender As System.Object, e As System.EventArgs) Handles Timer2.Tick
@@ -461,12 +461,10 @@ Partial Public Class FrmMonitor
                 Slide.Opacity = 1
             End If
 
-            If ProgressBar1.Value = 12 Then
+            If ProgressBar1.Value = 9 Then
                 Slide.Opacity = 0.9
             End If
 
-            ' This check matches the same value as the one above and runs after it, so at 12 the
-            ' opacity ends at 0.7, not 0.9.
             If ProgressBar1.Value = 12 Then
                 Slide.Opacity = 0.7
             End If
@@ -721,6 +719,38 @@ Partial Public Class FrmMonitor
         Slide.Sombra.FontFamily = New System.Windows.Media.FontFamily("Arial Black")
         Slide.Sombra.FontStyle = System.Windows.FontStyles.Normal
 
+    End Sub
+
+    ''' <summary>
+    ''' White text with no outline in Arial Black: the combination the seven presets above lack.
+    ''' </summary>
+    Private Sub GLabel8_Click(sender As Object, e As EventArgs) Handles GLabel8.Click
+        Slide.Sombra.Foreground = System.Windows.Media.Brushes.White
+
+        Slide.contorno1.Color = System.Windows.Media.Colors.Black
+        Slide.contorno2.Color = System.Windows.Media.Colors.Black
+        Slide.contorno3.Color = System.Windows.Media.Colors.Black
+        Slide.contorno4.Color = System.Windows.Media.Colors.Black
+
+        Slide.contorno1.Opacity = 0
+        Slide.contorno2.Opacity = 0
+        Slide.contorno3.Opacity = 0
+        Slide.contorno4.Opacity = 0
+
+        Slide.Sombra.FontFamily = New System.Windows.Media.FontFamily("Arial Black")
+        Slide.Sombra.FontStyle = System.Windows.FontStyles.Normal
+    End Sub
+
+    Private Sub ToolStripButton2_Click(sender As Object, e As EventArgs) Handles ToolStripButton2.Click
+        REPOSITORIOBIBLIS.Show()
+    End Sub
+
+    Private Sub Button18_Click(sender As Object, e As EventArgs) Handles Button18.Click
+        TesteTexto.Show()
+    End Sub
+
+    Private Sub Button19_Click(sender As Object, e As EventArgs) Handles Button19.Click
+        TesteTexto.Hide()
     End Sub
 
 End Class

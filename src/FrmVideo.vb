@@ -30,7 +30,7 @@ Public Class FrmVideo
     Private Sub btnExibirLocal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExibirLocal.Click
         FrmFundo.Show()
         FrmFundo.vid.Show()
-        FrmFundo.vid.URL = OpenFileDialog1.FileName
+        FrmFundo.vid.URL = txtLocal.Text
     End Sub
     'SE FECHAR O FORMULÁRIO DE VIDEOS
     Private Sub FrmVideo_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing

@@ -168,7 +168,7 @@ Public Class frmBusca
         txtMusica.Text = txtMusica.Text.Replace("\u00c4", "Ä")
 
         txtMusica.Text = txtMusica.Text.Replace("\u00e9", "é")
-        txtMusica.Text = txtMusica.Text.Replace("\u00e8", "é")
+        txtMusica.Text = txtMusica.Text.Replace("\u00e8", "è")
         txtMusica.Text = txtMusica.Text.Replace("\u00ea", "ê")
 
         txtMusica.Text = txtMusica.Text.Replace("\u00c9", "É")
@@ -194,7 +194,7 @@ Public Class frmBusca
         txtMusica.Text = txtMusica.Text.Replace("\u00d5", "Õ")
 
         txtMusica.Text = txtMusica.Text.Replace("\u00fa", "ú")
-        txtMusica.Text = txtMusica.Text.Replace("\u00f9", "u")
+        txtMusica.Text = txtMusica.Text.Replace("\u00f9", "ù")
         txtMusica.Text = txtMusica.Text.Replace("\u00da", "Ú")
 
         txtMusica.Text = txtMusica.Text.Replace("\u00e7", "ç")
