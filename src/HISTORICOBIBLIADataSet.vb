@@ -57,12 +57,15 @@ Namespace HISTORICOBIBLIADataSetTableAdapters
             End Using
         End Function
 
+        ''' <summary>A command with a parameter for each of the row's columns that its SQL names.</summary>
         Private Shared Function Comando(ByVal conexao As SqliteConnection, ByVal sql As String) As SqliteCommand
             Dim resultado As New SqliteCommand(sql, conexao)
-            resultado.Parameters.Add(New SqliteParameter("@traducao", DbType.String) With {.SourceColumn = "Tradução"})
-            resultado.Parameters.Add(New SqliteParameter("@livro", DbType.String) With {.SourceColumn = "Livro"})
-            resultado.Parameters.Add(New SqliteParameter("@capitulo", DbType.String) With {.SourceColumn = "Capitulo"})
-            resultado.Parameters.Add(New SqliteParameter("@id", DbType.Int64) With {.SourceColumn = "id", .SourceVersion = DataRowVersion.Original})
+            For Each parametro As SqliteParameter In {New SqliteParameter("@traducao", DbType.String) With {.SourceColumn = "Tradução"},
+                                                     New SqliteParameter("@livro", DbType.String) With {.SourceColumn = "Livro"},
+                                                     New SqliteParameter("@capitulo", DbType.String) With {.SourceColumn = "Capitulo"},
+                                                     New SqliteParameter("@id", DbType.Int64) With {.SourceColumn = "id", .SourceVersion = DataRowVersion.Original}}
+                If sql.Contains(parametro.ParameterName) Then resultado.Parameters.Add(parametro)
+            Next
             Return resultado
         End Function
 
