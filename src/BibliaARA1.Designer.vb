@@ -422,6 +422,7 @@ Partial Class BibliaARA1
         '
         'BIBLIA1DataGridView
         '
+        Me.BIBLIA1DataGridView.AllowUserToAddRows = False
         Me.BIBLIA1DataGridView.AllowUserToResizeColumns = False
         Me.BIBLIA1DataGridView.AllowUserToResizeRows = False
         Me.BIBLIA1DataGridView.AutoGenerateColumns = False

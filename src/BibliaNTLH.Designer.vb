@@ -417,6 +417,7 @@ Partial Class BibliaNTLH
         '
         'BIBLIA1DataGridView
         '
+        Me.BIBLIA1DataGridView.AllowUserToAddRows = False
         Me.BIBLIA1DataGridView.AllowUserToResizeColumns = False
         Me.BIBLIA1DataGridView.AllowUserToResizeRows = False
         Me.BIBLIA1DataGridView.AutoGenerateColumns = False

@@ -235,6 +235,7 @@ Partial Class BibliaRA
         '
         'BIBLIA1DataGridView
         '
+        Me.BIBLIA1DataGridView.AllowUserToAddRows = False
         Me.BIBLIA1DataGridView.AllowUserToResizeColumns = False
         Me.BIBLIA1DataGridView.AllowUserToResizeRows = False
         Me.BIBLIA1DataGridView.AutoGenerateColumns = False

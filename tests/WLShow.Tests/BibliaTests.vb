@@ -15,18 +15,19 @@ Public Class BibliaTests
     End Sub
 
     ''' <summary>
-    ''' Picking Salmos in the book list and typing 23 fills the grid's table with that chapter in
-    ''' verse order; typing a chapter that is not a number leaves it as it was. (Mono's DataGridView
-    ''' does not redraw bound rows reliably, so the table the grid binds to is read.)
+    ''' Picking Salmos in the book list and typing 23 shows that chapter in the grid in verse order,
+    ''' with no empty new row, and the bound text box that the verse handlers read holds verse 1;
+    ''' typing a chapter that is not a number leaves it as it was.
     ''' </summary>
-    Private Sub VerificarCapitulo(janela As Form, livros As ListBox, capitulo As TextBox, tabela As DataTable, versiculo As String, texto As String)
+    Private Sub VerificarCapitulo(janela As Form, livros As ListBox, capitulo As TextBox, grade As DataGridView, texto As TextBox, versiculo As String)
         janela.Show()
         livros.SelectedItem = "Salmos"
         capitulo.Text = "23"
-        Assert.Equal({"1", "2", "3"}, Coluna(tabela, versiculo))
-        Assert.Equal("O Senhor é o meu pastor", Coluna(tabela, texto)(0))
+        Dim versiculos = Function() grade.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Convert.ToString(CType(r.DataBoundItem, DataRowView)(versiculo))).ToArray()
+        Assert.Equal({"1", "2", "3"}, versiculos())
+        Assert.Equal("O Senhor é o meu pastor", texto.Text)
         capitulo.Text = "2x"
-        Assert.Equal({"1", "2", "3"}, Coluna(tabela, versiculo))
+        Assert.Equal({"1", "2", "3"}, versiculos())
         janela.Close()
     End Sub
 
@@ -34,33 +35,33 @@ Public Class BibliaTests
     Public Sub NVI_MostraOCapituloEscolhido()
         Semear()
         Dim w As New BibliaNVI()
-        VerificarCapitulo(w, w.ListBox1, w.capituloNVI, w.NVIDataSet.BIBLIA, "VER", "TEXTO")
+        VerificarCapitulo(w, w.ListBox1, w.capituloNVI, w.BIBLIANVIDataGridView, w.NVITextBox, "VER")
     End Sub
 
     <Fact>
     Public Sub ARC_MostraOCapituloEscolhido()
         Semear()
         Dim w As New BibliaARA1()
-        VerificarCapitulo(w, w.ListBox1, w.capituloNVI, w.ARCDataSet.BIBLIA1, "VER", "TEXTO")
+        VerificarCapitulo(w, w.ListBox1, w.capituloNVI, w.BIBLIA1DataGridView, w.TEXTOTextBox, "VER")
     End Sub
 
     <Fact>
     Public Sub NTLH_MostraOCapituloEscolhido()
         Semear()
         Dim w As New BibliaNTLH()
-        VerificarCapitulo(w, w.ListBox1, w.capituloNVI, w.NTLHDataSet.Bible2, "VERSE", "BIBLETEXT")
+        VerificarCapitulo(w, w.ListBox1, w.capituloNVI, w.BIBLIA1DataGridView, w.BIBLETEXTTextBox, "VERSE")
     End Sub
 
     <Fact>
     Public Sub ARA_MostraOCapituloEscolhido()
         Semear()
         Dim w As New BibliaRA()
-        VerificarCapitulo(w, w.ListBox1, w.capituloNVI, w.ARADataSet.Bible3, "VERSE", "BIBLETEXT")
+        VerificarCapitulo(w, w.ListBox1, w.capituloNVI, w.BIBLIA1DataGridView, w.BIBLETEXTTextBox, "VERSE")
     End Sub
 
     ''' <summary>
     ''' Each window's translation buttons open the next translation at the same book and chapter:
-    ''' NVI to ARC, ARC to NTLH, NTLH to ARA and ARA back to NVI.
+    ''' NVI to ARC, ARC to NTLH, NTLH to ARA and ARA back to NVI, and close the window left.
     ''' </summary>
     <Fact>
     Public Sub BotoesDeTraducaoAbremOMesmoCapitulo()
@@ -71,12 +72,18 @@ Public Class BibliaTests
         forms.BibliaNVI.capituloNVI.Text = "23"
         forms.BibliaNVI.BIBLIA_ARC.PerformClick()
         Assert.Equal({"1", "2", "3"}, Coluna(forms.BibliaARA1.ARCDataSet.BIBLIA1, "VER"))
-        forms.BibliaARA1.Button9.PerformClick()
+        Dim arc As BibliaARA1 = forms.BibliaARA1
+        arc.Button9.PerformClick()
+        Assert.True(arc.IsDisposed)
         Assert.Equal({"1", "2", "3"}, Coluna(forms.BibliaNTLH.NTLHDataSet.Bible2, "VERSE"))
-        forms.BibliaNTLH.Button9.PerformClick()
+        Dim ntlh As BibliaNTLH = forms.BibliaNTLH
+        ntlh.Button9.PerformClick()
+        Assert.True(ntlh.IsDisposed)
         Assert.Equal("Salmos", forms.BibliaRA.txtLivroBibliaNVI.Text)
         Assert.Equal({"1", "2", "3"}, Coluna(forms.BibliaRA.ARADataSet.Bible3, "VERSE"))
-        forms.BibliaRA.ButtonNVI.PerformClick()
+        Dim ara As BibliaRA = forms.BibliaRA
+        ara.ButtonNVI.PerformClick()
+        Assert.True(ara.IsDisposed)
         Assert.Equal({"1", "2", "3"}, Coluna(forms.BibliaNVI.NVIDataSet.BIBLIA, "VER"))
         forms.BibliaNVI.Close()
     End Sub
