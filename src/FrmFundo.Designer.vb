@@ -19,12 +19,10 @@ Partial Class FrmFundo
     Private Sub InitializeComponent()
         Me.vid = New AxWMPLib.AxWindowsMediaPlayer()
         Me.PnJanela = New System.Windows.Forms.Panel()
-        Me.LblJanela = New System.Windows.Forms.Label()
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.lblTEXTO = New System.Windows.Forms.Label()
         Me.IMG = New System.Windows.Forms.PictureBox()
         Me.VIDEO = New AxShockwaveFlashObjects.AxShockwaveFlash()
-        Me.PnJanela.SuspendLayout()
         Me.Panel1.SuspendLayout()
         CType(Me.IMG, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -39,19 +37,10 @@ Partial Class FrmFundo
         'PnJanela
         '
         Me.PnJanela.BackColor = System.Drawing.Color.FromArgb(CType(CType(40, Byte), Integer), CType(CType(40, Byte), Integer), CType(CType(40, Byte), Integer))
-        Me.PnJanela.Controls.Add(Me.LblJanela)
         Me.PnJanela.Dock = System.Windows.Forms.DockStyle.Top
         Me.PnJanela.Name = "PnJanela"
         Me.PnJanela.Size = New System.Drawing.Size(800, 24)
         Me.PnJanela.TabIndex = 1
-        '
-        'LblJanela
-        '
-        Me.LblJanela.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.LblJanela.ForeColor = System.Drawing.Color.Silver
-        Me.LblJanela.Name = "LblJanela"
-        Me.LblJanela.Text = "Tela de projeção (modo janela)"
-        Me.LblJanela.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'Panel1
         '
@@ -102,7 +91,6 @@ Partial Class FrmFundo
         Me.Name = "FrmFundo"
         Me.ShowInTaskbar = False
         Me.Text = "FrmFundo"
-        Me.PnJanela.ResumeLayout(False)
         Me.Panel1.ResumeLayout(False)
         Me.Panel1.PerformLayout()
         CType(Me.IMG, System.ComponentModel.ISupportInitialize).EndInit()
@@ -111,7 +99,6 @@ Partial Class FrmFundo
     End Sub
     Friend WithEvents vid As AxWMPLib.AxWindowsMediaPlayer
     Friend WithEvents PnJanela As System.Windows.Forms.Panel
-    Friend WithEvents LblJanela As System.Windows.Forms.Label
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents lblTEXTO As System.Windows.Forms.Label
     Friend WithEvents IMG As System.Windows.Forms.PictureBox

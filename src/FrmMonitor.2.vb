@@ -378,6 +378,7 @@ Partial Public Class FrmMonitor
             ' the fade-in.
             Slide.Opacity = 0
             Timer1.Start()
+            Timer2.Stop()
             ProgressBar1.Value = 1
         Else
             ' Without the transition, full opacity is set at once, which also undoes a fade left
