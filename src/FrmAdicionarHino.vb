@@ -11,18 +11,17 @@ Public Class FrmAdicionarHino
         If cantor.Text = "" Then
             Try
                 Dim arq As String = "C:\WLShow\HINOS\" & txtNomeDaMusica.Text
-                ' Append is True, so reusing an existing title adds these lyrics to the end of
-                ' that file.
-                My.Computer.FileSystem.WriteAllText(arq, TxtMusica1.Text, True, System.Text.Encoding.UTF8)
+                ' Append is False, so reusing an existing title replaces that file's lyrics.
+                My.Computer.FileSystem.WriteAllText(arq, TxtMusica1.Text, False, System.Text.Encoding.UTF8)
                 Me.Hide()
                 FrmMonitor.listbusca.Hide()
                 FrmMonitor.AddListaDeMusicas()
-            Catch : End Try
+            Catch : MsgBox("Erro - Use apenas letras e números") : End Try
         Else
             Try
                 ' The file name is "singer - title", with no extension added.
                 Dim arq As String = "C:\WLShow\HINOS\" & cantor.Text & " - " & txtNomeDaMusica.Text
-                My.Computer.FileSystem.WriteAllText(arq, TxtMusica1.Text, True, System.Text.Encoding.UTF8)
+                My.Computer.FileSystem.WriteAllText(arq, TxtMusica1.Text, False, System.Text.Encoding.UTF8)
                 Me.Hide()
                 FrmMonitor.listbusca.Hide()
                 FrmMonitor.AddListaDeMusicas()

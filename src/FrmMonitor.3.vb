@@ -490,7 +490,7 @@ Partial Public Class FrmMonitor
                 End If
             End If
         Catch
-
+            MsgBox("erro")
         End Try
     End Sub
 
@@ -498,8 +498,8 @@ Partial Public Class FrmMonitor
         Try
 
 
-            ' The editor is shown before SELedi fills it. If filling fails, the form stays open
-            ' with its previous content and no message.
+            ' The editor is shown before SELedi fills it. If filling fails, SELedi shows a message
+            ' and the form stays open with its previous content.
             frmEditar.Show()
             SELedi()
 

@@ -11,9 +11,10 @@ Public Class FrmVideo
 
     'BOTÃO PESQUISAR ARQUIVO LOCAL
     Private Sub btnEscolher_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEscolher.Click
-        ' Errors from the dialog or the player are ignored without any message.
+        ' Cancelling the dialog keeps the file already chosen. Errors from the dialog or the
+        ' player are ignored without any message.
         Try
-            OpenFileDialog1.ShowDialog()
+            If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
             txtLocal.Text = OpenFileDialog1.FileName
             Try
                 FrmFundo.Show()

@@ -11,12 +11,13 @@ Public Class frmBusca
     ''' </summary>
     Public Function pegaHTML(ByVal URL As String) As String
         'cria um objeto WebClient
-        Dim oCliente As New WebClient
-        'cria um array de bytes com os dados retornados
-        'pela URL que foi passada no método
-        Dim arrHTML As Byte() = oCliente.DownloadData(URL)
-        'retorna o HTML obtido
-        Return New System.Text.UTF8Encoding().GetString(arrHTML)
+        Using oCliente As New WebClient
+            'cria um array de bytes com os dados retornados
+            'pela URL que foi passada no método
+            Dim arrHTML As Byte() = oCliente.DownloadData(URL)
+            'retorna o HTML obtido
+            Return New System.Text.UTF8Encoding().GetString(arrHTML)
+        End Using
     End Function
 
     Private Sub BuscaNetNovo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -24,7 +25,7 @@ Public Class frmBusca
     Sub pesq()
         ' Any failure in the search, not only a network one, ends at this message.
         Try
-            Var1955_2002.Text = pegaHTML("http://api.vagalume.com.br/search.mus?apikey=YOUR_API_KEY&q=" & TXTPesquisa.Text)
+            Var1955_2002.Text = pegaHTML("http://api.vagalume.com.br/search.mus?apikey=YOUR_API_KEY&q=" & Uri.EscapeDataString(TXTPesquisa.Text))
             EXPRESOES()
             Try
                 Dim linha As String
@@ -111,6 +112,7 @@ Public Class frmBusca
     ''' query parameters.
     ''' </summary>
     Private Sub listMUSICAS_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles listMUSICAS.SelectedIndexChanged
+        If listMUSICAS.SelectedItem Is Nothing Then Exit Sub
         txtTitulo.Text = listMUSICAS.SelectedItem
         txtTitulo.Text = txtTitulo.Text.Replace("+", "")
         txtTitulo.Text = txtTitulo.Text.Replace(" - ", "&art=")
@@ -118,10 +120,16 @@ Public Class frmBusca
     End Sub
 
     ''' <summary>
-    ''' Setting txtURL in listMUSICAS_SelectedIndexChanged is what triggers this download.
+    ''' Setting txtURL in listMUSICAS_SelectedIndexChanged is what triggers this download. A failed
+    ''' download shows the network message and leaves the lyrics as they were.
     ''' </summary>
     Private Sub txtURL_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtURL.TextChanged
-        txtMusica.Text = pegaHTML(txtURL.Text)
+        Try
+            txtMusica.Text = pegaHTML(txtURL.Text)
+        Catch
+            MsgBox("ERRO DE REDE:" & vbCrLf & "Verifique se você está conectado com a internet.")
+            Exit Sub
+        End Try
         txtMusica.Text = txtMusica.Text.Replace("\n", vbCrLf)
 
         txtMusica.Text = txtMusica.Text.Replace(string1.Text, "")

@@ -39,6 +39,27 @@ Friend Module Ambiente
         Return tabela.Rows.Cast(Of DataRow)().Select(Function(r) Convert.ToString(r(nome))).ToArray()
     End Function
 
+    ''' <summary>
+    ''' Runs a step that opens a modal dialog and closes that dialog as its Cancel button does;
+    ''' returns the dialog's caption, or Nothing when none opened. Messages left by earlier windows
+    ''' are handled first, or under Mono the dialog can return at once.
+    ''' </summary>
+    Friend Function Cancelar(passo As Action) As String
+        Dim titulo As String = Nothing
+        Using relogio As New Windows.Forms.Timer With {.Interval = 200}
+            AddHandler relogio.Tick, Sub()
+                                         For Each dialogo As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToArray()
+                                             titulo = dialogo.Text
+                                             dialogo.Close()
+                                         Next
+                                     End Sub
+            Processar(100)
+            relogio.Start()
+            passo()
+        End Using
+        Return titulo
+    End Function
+
     ''' <summary>Raises a key press on a control, as the operator's typing does.</summary>
     Friend Sub Tecla(controle As Control, tecla As Keys)
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(controle, {New KeyEventArgs(tecla)})

@@ -15,12 +15,15 @@ Public Class BibliaTests
     End Sub
 
     ''' <summary>
-    ''' Picking Salmos in the book list and typing 23 shows that chapter in the grid in verse order,
+    ''' The book list holds the 66 books in order, each once. Picking Salmos in it and typing 23
+    ''' shows that chapter in the grid in verse order,
     ''' with no empty new row, and the bound text box that the verse handlers read holds verse 1;
     ''' typing a chapter that is not a number leaves it as it was.
     ''' </summary>
     Private Sub VerificarCapitulo(janela As Form, livros As ListBox, capitulo As TextBox, grade As DataGridView, texto As TextBox, versiculo As String)
         janela.Show()
+        Assert.Equal(66, livros.Items.Count)
+        Assert.Equal({"Obadias", "Jonas", "Miquéias", "Naum", "Habacuque"}, livros.Items.Cast(Of String)().Skip(30).Take(5))
         livros.SelectedItem = "Salmos"
         capitulo.Text = "23"
         Dim versiculos = Function() grade.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Convert.ToString(CType(r.DataBoundItem, DataRowView)(versiculo))).ToArray()

@@ -43,14 +43,29 @@ Public Class BuscaTests
         Assert.Equal(busca.txtMusica.Text, forms.FrmAdicionarHino.TxtMusica1.Text)
     End Sub
 
+    ''' <summary>
+    ''' A search with no match lists nothing; picking a song while offline shows the network
+    ''' message and leaves the lyrics as they were.
+    ''' </summary>
     <Fact>
-    Public Sub PesquisaSemResultadoNaoListaNada()
+    Public Sub PesquisaSemResultadoOuSemRedeNaoMudaNada()
         Assert.NotNull(Servico)
         Using busca As New frmBusca()
             busca.Show()
             busca.TXTPesquisa.Text = "nenhuma canção assim"
             Tecla(busca.TXTPesquisa, Keys.Enter)
             Assert.Equal(0, busca.listMUSICAS.Items.Count)
+            busca.TXTPesquisa.Text = "luz"
+            Tecla(busca.TXTPesquisa, Keys.Enter)
+            Assert.Equal(1, busca.listMUSICAS.Items.Count)
+            busca.txtMusica.Text = "letra anterior"
+            Try
+                WebRequest.DefaultWebProxy = New WebProxy("127.0.0.1", 9)
+                Assert.NotNull(Cancelar(Sub() busca.listMUSICAS.SelectedIndex = 0))
+            Finally
+                WebRequest.DefaultWebProxy = New WebProxy("127.0.0.1", Servico.Porta)
+            End Try
+            Assert.Equal("letra anterior", busca.txtMusica.Text)
         End Using
     End Sub
 

@@ -50,8 +50,8 @@ Public Class ProjecaoTests
     End Sub
 
     ''' <summary>
-    ''' A pasted direct link plays through the media player over the background; closing the
-    ''' videos window stops and hides it.
+    ''' A pasted direct link plays through the media player over the background, and cancelling the
+    ''' file dialog keeps it; closing the videos window stops and hides it.
     ''' </summary>
     <Fact>
     Public Sub VideoColadoTocaEFecharPara()
@@ -60,6 +60,9 @@ Public Class ProjecaoTests
         forms.FrmVideo.txtLocal.Text = "http://midia.example/culto.mp4"
         forms.FrmVideo.btnExibirLocal.PerformClick()
         Assert.True(forms.FrmFundo.vid.Visible)
+        Assert.Equal("http://midia.example/culto.mp4", forms.FrmFundo.vid.URL)
+        Assert.Equal("Escolher Vídeo", Cancelar(AddressOf forms.FrmVideo.btnEscolher.PerformClick))
+        Assert.Equal("http://midia.example/culto.mp4", forms.FrmVideo.txtLocal.Text)
         Assert.Equal("http://midia.example/culto.mp4", forms.FrmFundo.vid.URL)
         forms.FrmVideo.Close()
         Assert.False(forms.FrmFundo.vid.Visible)
