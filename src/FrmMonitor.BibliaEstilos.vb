@@ -21,14 +21,14 @@ Partial Public Class FrmMonitor
             Else
                 ' With nothing selected, SelectedItem is Nothing and the path is only the folder.
                 ' That is how an empty selection is detected below.
-                Dim pasta = "C:\WLShow\HINOS\" & ListaMusica.SelectedItem
+                Dim path = "C:\WLShow\HINOS\" & ListaMusica.SelectedItem
 
-                If pasta = "C:\WLShow\HINOS\" Then
+                If path = "C:\WLShow\HINOS\" Then
                     MsgBox("Você deve primeiro selecionar o louvor que deseja exibir", MsgBoxStyle.Exclamation)
 
                 Else
 
-                    TxtMusica.Text = My.Computer.FileSystem.ReadAllText(pasta, System.Text.Encoding.Default)
+                    TxtMusica.Text = My.Computer.FileSystem.ReadAllText(path, System.Text.Encoding.Default)
 
                 End If
 
@@ -221,7 +221,7 @@ Partial Public Class FrmMonitor
         BibliaNVI.Show()
     End Sub
 
-    Private Sub Button9_Click_1(sender As System.Object, e As System.EventArgs) Handles ButtonNVI.Click
+    Private Sub ButtonNVI_Click(sender As System.Object, e As System.EventArgs) Handles ButtonNVI.Click
         BibliaNVI.Show()
     End Sub
 
@@ -344,7 +344,7 @@ Partial Public Class FrmMonitor
     ''' Unlike DGVBiblia_MouseClick this has no Try, so a click with no current row raises an
     ''' unhandled exception.
     ''' </summary>
-    Private Sub DataGridView1_CellContentClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGVBiblia.CellContentClick
+    Private Sub DGVBiblia_CellContentClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGVBiblia.CellContentClick
 
         Me.TextBox1.Text = Me.DGVBiblia.CurrentRow.Cells(0).Value
         Me.TextBoxLivroBiblia.Text = Me.DGVBiblia.CurrentRow.Cells(1).Value

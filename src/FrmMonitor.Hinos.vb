@@ -14,12 +14,12 @@ Partial Public Class FrmMonitor
         CheckBiblia.Checked = True
     End Sub
 
-    Private Sub MultiLineListBox1_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles listestrofes.SelectedIndexChanged
+    Private Sub listestrofes_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles listestrofes.SelectedIndexChanged
         Try
             CheckHinos.Checked = True
             CheckTema.Checked = False
             CheckBiblia.Checked = False
-            Slide.Sombra.Text = CType(listestrofes, ListBox).SelectedItem
+            Slide.Sombra.Text = listestrofes.SelectedItem
             ' Opacity starts at 0 and Timer1 fades it in. Resetting the bar to 1 restarts the fade
             ' count from the beginning on every stanza change.
             If EfeitoTransição.Checked = True Then
@@ -124,13 +124,13 @@ Partial Public Class FrmMonitor
             ' breaks remain, so the split yields the same list. For example, "A\r\n\r\nB" becomes
             ' "A*B" and gives stanzas "A" and "B". Any literal "*" in a hymn also splits a stanza.
             TxtMusica.Text = TxtMusica.Text.Replace(vbCrLf & vbCrLf, "*")
-            CType(listestrofes, ListBox).Items.Clear()
+            listestrofes.Items.Clear()
             Dim f As String
             Dim wordsArray As String()
             wordsArray = TxtMusica.Text.Split(New Char() {"*"})
-            CType(listestrofes, ListBox).Items.Clear()
+            listestrofes.Items.Clear()
             For Each f In wordsArray
-                CType(listestrofes, ListBox).Items.Add(f)
+                listestrofes.Items.Add(f)
             Next
         Catch
 
@@ -174,10 +174,10 @@ Partial Public Class FrmMonitor
         End Try
     End Sub
 
-    Public Sub proc1()
+    Public Sub procuraHino()
         Try
 
-            Dim s, nome As String
+            Dim s As String
             Dim i, n As Integer
             listbusca.Items.Clear()
             listbusca.Visible = True
@@ -187,8 +187,7 @@ Partial Public Class FrmMonitor
                 ' InStr returns 0 when there is no match, and any other value counts as True. An
                 ' empty search text matches every name, but the list is then hidden below.
                 If InStr(s.ToLower, txtProcHino.Text.ToLower) Then
-                    nome = s
-                    listbusca.Items.Add(nome)
+                    listbusca.Items.Add(s)
                 End If
             Next i
 
@@ -364,7 +363,7 @@ Partial Public Class FrmMonitor
     Private Sub txtProcHino_KeyDown(sender As Object, e As KeyEventArgs) Handles txtProcHino.KeyDown
         Try
             If e.KeyCode = Keys.Enter Then
-                proc1()
+                procuraHino()
             End If
         Catch ex As Exception
 
@@ -613,7 +612,6 @@ Partial Public Class FrmMonitor
 
     Private Sub ButtonSalvar_Click(sender As System.Object, e As System.EventArgs) Handles ButtonSalvar.Click
         Dim line As String
-        Dim nm As String = vbNewLine
         ' False overwrites the previous agenda, and each item is written as a line of UTF-8 text.
         Dim objWriter As New StreamWriter("C:\WLShow\historico.txt", False, System.Text.Encoding.UTF8)
         For Each line In historicoMusicas.Items
@@ -627,15 +625,15 @@ Partial Public Class FrmMonitor
         Try
             Dim file As String = My.Computer.FileSystem.ReadAllText("C:\WLShow\historico.txt", System.Text.Encoding.Default)
             Dim resul As String
-            Dim numero() As String
+            Dim linhas() As String
             ' Dropping LF and splitting on CR turns each saved CRLF line into one item. A file
             ' ending in CRLF, such as "A\r\nB\r\n", gives "A", "B" and a trailing empty entry.
             ' AddRange appends to the current agenda without clearing it.
             resul = file.Replace(vbLf, String.Empty)
 
-            numero = resul.Split(vbCr)
+            linhas = resul.Split(vbCr)
 
-            historicoMusicas.Items.AddRange(numero)
+            historicoMusicas.Items.AddRange(linhas)
         Catch
             MsgBox("Não foi encontrada nenhum hino na agenda")
         End Try

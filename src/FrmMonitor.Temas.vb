@@ -41,10 +41,10 @@ Partial Public Class FrmMonitor
     Private Sub FrmMonitor_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated
         Try
             If System.Windows.Forms.Screen.AllScreens.Length < 2 Then
-                Slide.WindowState = WindowState.Normal
+                Slide.WindowState = System.Windows.WindowState.Normal
             Else
                 Slide.Show()
-                Slide.WindowState = WindowState.Maximized
+                Slide.WindowState = System.Windows.WindowState.Maximized
             End If
 
         Catch ex As Exception
@@ -88,7 +88,7 @@ Partial Public Class FrmMonitor
             Slide.Left = 1400
             ' The slide is kept as a normal window so it does not cover the operator's only
             ' screen.
-            Slide.WindowState = WindowState.Normal
+            Slide.WindowState = System.Windows.WindowState.Normal
             ' The Flash preview is stopped in single-screen mode.
             FlashVisualiza.Stop()
 
@@ -207,10 +207,10 @@ Partial Public Class FrmMonitor
     End Sub
 
     ''' <summary>
-    ''' Each of T1 to t8 shows only its own selection marker, hides the other seven, and puts that
-    ''' theme's picture behind the projected text.
+    ''' Each of SelecionaTema1 to SelecionaTema8 shows only its own selection marker, hides the
+    ''' other seven, and puts that theme's picture behind the projected text.
     ''' </summary>
-    Sub T1()
+    Sub SelecionaTema1()
         Tema1Selecionado.Visible = True
         Tema2Selecionado.Visible = False
         Tema3Selecionado.Visible = False
@@ -224,7 +224,7 @@ Partial Public Class FrmMonitor
         FrmFundo.IMG.Image = PicTemaCulto1.Image
     End Sub
 
-    Sub T2()
+    Sub SelecionaTema2()
         Tema1Selecionado.Visible = False
         Tema2Selecionado.Visible = True
         Tema3Selecionado.Visible = False
@@ -236,7 +236,7 @@ Partial Public Class FrmMonitor
         FrmFundo.IMG.Image = PicTemaCulto2.Image
     End Sub
 
-    Sub t3()
+    Sub SelecionaTema3()
         Tema1Selecionado.Visible = False
         Tema2Selecionado.Visible = False
         Tema3Selecionado.Visible = True
@@ -248,7 +248,7 @@ Partial Public Class FrmMonitor
         FrmFundo.IMG.Image = PicTemaCulto3.Image
     End Sub
 
-    Sub t4()
+    Sub SelecionaTema4()
         Tema1Selecionado.Visible = False
         Tema2Selecionado.Visible = False
         Tema3Selecionado.Visible = False
@@ -260,7 +260,7 @@ Partial Public Class FrmMonitor
         FrmFundo.IMG.Image = PicTemaCulto4.Image
     End Sub
 
-    Sub t5()
+    Sub SelecionaTema5()
         Tema1Selecionado.Visible = False
         Tema2Selecionado.Visible = False
         Tema3Selecionado.Visible = False
@@ -272,7 +272,7 @@ Partial Public Class FrmMonitor
         FrmFundo.IMG.Image = PicTemaCulto5.Image
     End Sub
 
-    Sub t6()
+    Sub SelecionaTema6()
         Tema1Selecionado.Visible = False
         Tema2Selecionado.Visible = False
         Tema3Selecionado.Visible = False
@@ -284,7 +284,7 @@ Partial Public Class FrmMonitor
         FrmFundo.IMG.Image = PicTemaCulto6.Image
     End Sub
 
-    Sub t7()
+    Sub SelecionaTema7()
         Tema1Selecionado.Visible = False
         Tema2Selecionado.Visible = False
         Tema3Selecionado.Visible = False
@@ -296,7 +296,7 @@ Partial Public Class FrmMonitor
         FrmFundo.IMG.Image = PicTemaCulto7.Image
     End Sub
 
-    Sub t8()
+    Sub SelecionaTema8()
         Tema1Selecionado.Visible = False
         Tema2Selecionado.Visible = False
         Tema3Selecionado.Visible = False
@@ -308,43 +308,43 @@ Partial Public Class FrmMonitor
         FrmFundo.IMG.Image = PicTemaCulto8.Image
     End Sub
 
-    Private Sub PicTemaCulto1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicTemaCulto1.Click
-        T1()
+    Private Sub PicTemaCulto1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicTemaCulto1.Click
+        SelecionaTema1()
         FrmFundo.IMG.Image = PicTemaCulto1.Image
     End Sub
 
     Private Sub PicTemaCulto2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicTemaCulto2.Click
-        T2()
+        SelecionaTema2()
         FrmFundo.IMG.Image = PicTemaCulto2.Image
     End Sub
 
     Private Sub PicTemaCulto3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicTemaCulto3.Click
-        t3()
+        SelecionaTema3()
         FrmFundo.IMG.Image = PicTemaCulto3.Image
     End Sub
 
     Private Sub PicTemaCulto4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicTemaCulto4.Click
-        t4()
+        SelecionaTema4()
         FrmFundo.IMG.Image = PicTemaCulto4.Image
     End Sub
 
     Private Sub PicTemaCulto5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicTemaCulto5.Click
-        t5()
+        SelecionaTema5()
         FrmFundo.IMG.Image = PicTemaCulto5.Image
     End Sub
 
     Private Sub PicTemaCulto6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicTemaCulto6.Click
-        t6()
+        SelecionaTema6()
         FrmFundo.IMG.Image = PicTemaCulto6.Image
     End Sub
 
     Private Sub PicTemaCulto7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicTemaCulto7.Click
-        t7()
+        SelecionaTema7()
         FrmFundo.IMG.Image = PicTemaCulto7.Image
     End Sub
 
     Private Sub PicTemaCulto8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicTemaCulto8.Click
-        t8()
+        SelecionaTema8()
         FrmFundo.IMG.Image = PicTemaCulto8.Image
     End Sub
 
