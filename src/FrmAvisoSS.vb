@@ -6,7 +6,7 @@ Public Class FrmAvisoss
 
     End Sub
 
-    Private Sub Button1_Click(ByVal ender As Object, _
+    Private Sub Button1_Click(ByVal sender As Object, _
                        ByVal e As System.EventArgs) Handles Button1.Click
 
         If Me.FontDialog1.ShowDialog() <> Windows.Forms.DialogResult.Cancel Then
@@ -16,7 +16,7 @@ Public Class FrmAvisoss
         End If
 
     End Sub
-    Private Sub Button2_Click(ByVal ender As Object, _
+    Private Sub Button2_Click(ByVal sender As Object, _
                         ByVal e As System.EventArgs) Handles Button2.Click
 
         If Me.ColorDialog1.ShowDialog() <> Windows.Forms.DialogResult.Cancel Then
@@ -26,7 +26,7 @@ Public Class FrmAvisoss
         End If
 
     End Sub
-    Private Sub Button3_Click(ByVal ender As Object, _
+    Private Sub Button3_Click(ByVal sender As Object, _
                        ByVal e As System.EventArgs) Handles Button3.Click
         ' ColorDialog1 is shared with the text colour, so it opens on the last colour picked.
         If Me.ColorDialog1.ShowDialog() <> Windows.Forms.DialogResult.Cancel Then
@@ -35,7 +35,7 @@ Public Class FrmAvisoss
 
         End If
     End Sub
-    Private Sub Buttonapli(ByVal ender As Object, _
+    Private Sub Buttonapli(ByVal sender As Object, _
                      ByVal e As System.EventArgs) Handles Button4.Click
         FrmFundo.Panel1.Show()
         FrmFundo.lblTEXTO.ForeColor = Me.Label2.ForeColor

@@ -26,7 +26,7 @@ Partial Class frmBusca
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmBusca))
         Me.Label2 = New System.Windows.Forms.Label()
         Me.PictureBox2 = New System.Windows.Forms.PictureBox()
-        Me.listboxManeger1 = New System.Windows.Forms.PictureBox()
+        Me.PicPesquisa = New System.Windows.Forms.PictureBox()
         Me.ListResultados = New System.Windows.Forms.ListBox()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Label1 = New System.Windows.Forms.Label()
@@ -35,7 +35,7 @@ Partial Class frmBusca
         Me.string2 = New System.Windows.Forms.TextBox()
         Me.string3 = New System.Windows.Forms.TextBox()
         Me.string4 = New System.Windows.Forms.TextBox()
-        Me.Var1955_2002 = New System.Windows.Forms.TextBox()
+        Me.txtResposta = New System.Windows.Forms.TextBox()
         Me.txtMusica = New System.Windows.Forms.TextBox()
         Me.txtTitulo = New System.Windows.Forms.TextBox()
         Me.txtArtistaMusica = New System.Windows.Forms.ListBox()
@@ -46,7 +46,7 @@ Partial Class frmBusca
         Me.listMUSICAS = New System.Windows.Forms.ListBox()
         Me.Panel1 = New System.Windows.Forms.Panel()
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.listboxManeger1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PicPesquisa, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Panel1.SuspendLayout()
         Me.SuspendLayout()
@@ -75,18 +75,18 @@ Partial Class frmBusca
         Me.PictureBox2.TabStop = False
         Me.ToolTip1.SetToolTip(Me.PictureBox2, "Letras de Músicas")
         '
-        'listboxManeger1
+        'PicPesquisa
         '
-        Me.listboxManeger1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
-        Me.listboxManeger1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.listboxManeger1.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.listboxManeger1.Image = CType(resources.GetObject("listboxManeger1.Image"), System.Drawing.Image)
-        Me.listboxManeger1.Location = New System.Drawing.Point(472, 47)
-        Me.listboxManeger1.Name = "listboxManeger1"
-        Me.listboxManeger1.Size = New System.Drawing.Size(39, 30)
-        Me.listboxManeger1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.listboxManeger1.TabIndex = 75
-        Me.listboxManeger1.TabStop = False
+        Me.PicPesquisa.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.PicPesquisa.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PicPesquisa.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.PicPesquisa.Image = CType(resources.GetObject("PicPesquisa.Image"), System.Drawing.Image)
+        Me.PicPesquisa.Location = New System.Drawing.Point(472, 47)
+        Me.PicPesquisa.Name = "PicPesquisa"
+        Me.PicPesquisa.Size = New System.Drawing.Size(39, 30)
+        Me.PicPesquisa.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.PicPesquisa.TabIndex = 75
+        Me.PicPesquisa.TabStop = False
         '
         'ListResultados
         '
@@ -165,16 +165,16 @@ Partial Class frmBusca
         Me.string4.Text = ","
         Me.string4.Visible = False
         '
-        'Var1955_2002
+        'txtResposta
         '
-        Me.Var1955_2002.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
-        Me.Var1955_2002.Location = New System.Drawing.Point(253, 91)
-        Me.Var1955_2002.Multiline = True
-        Me.Var1955_2002.Name = "Var1955_2002"
-        Me.Var1955_2002.ScrollBars = System.Windows.Forms.ScrollBars.Both
-        Me.Var1955_2002.Size = New System.Drawing.Size(73, 67)
-        Me.Var1955_2002.TabIndex = 61
-        Me.Var1955_2002.Visible = False
+        Me.txtResposta.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.txtResposta.Location = New System.Drawing.Point(253, 91)
+        Me.txtResposta.Multiline = True
+        Me.txtResposta.Name = "txtResposta"
+        Me.txtResposta.ScrollBars = System.Windows.Forms.ScrollBars.Both
+        Me.txtResposta.Size = New System.Drawing.Size(73, 67)
+        Me.txtResposta.TabIndex = 61
+        Me.txtResposta.Visible = False
         '
         'txtMusica
         '
@@ -280,14 +280,14 @@ Partial Class frmBusca
         Me.ClientSize = New System.Drawing.Size(534, 612)
         Me.Controls.Add(Me.Panel1)
         Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.listboxManeger1)
+        Me.Controls.Add(Me.PicPesquisa)
         Me.Controls.Add(Me.ListResultados)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.string1)
         Me.Controls.Add(Me.string2)
         Me.Controls.Add(Me.string3)
         Me.Controls.Add(Me.string4)
-        Me.Controls.Add(Me.Var1955_2002)
+        Me.Controls.Add(Me.txtResposta)
         Me.Controls.Add(Me.txtMusica)
         Me.Controls.Add(Me.txtTitulo)
         Me.Controls.Add(Me.txtArtistaMusica)
@@ -304,7 +304,7 @@ Partial Class frmBusca
         Me.Text = "Procurar Musics na Internet"
         Me.TopMost = True
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.listboxManeger1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PicPesquisa, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Panel1.ResumeLayout(False)
         Me.ResumeLayout(False)
@@ -314,14 +314,14 @@ Partial Class frmBusca
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
-    Friend WithEvents listboxManeger1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PicPesquisa As System.Windows.Forms.PictureBox
     Friend WithEvents ListResultados As System.Windows.Forms.ListBox
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents string1 As System.Windows.Forms.TextBox
     Friend WithEvents string2 As System.Windows.Forms.TextBox
     Friend WithEvents string3 As System.Windows.Forms.TextBox
     Friend WithEvents string4 As System.Windows.Forms.TextBox
-    Friend WithEvents Var1955_2002 As System.Windows.Forms.TextBox
+    Friend WithEvents txtResposta As System.Windows.Forms.TextBox
     Friend WithEvents txtMusica As System.Windows.Forms.TextBox
     Friend WithEvents txtTitulo As System.Windows.Forms.TextBox
     Friend WithEvents txtArtistaMusica As System.Windows.Forms.ListBox

@@ -20,34 +20,21 @@ Public Class frmBusca
         End Using
     End Function
 
-    Private Sub BuscaNetNovo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmBusca_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     End Sub
     Sub pesq()
         ' Any failure in the search, not only a network one, ends at this message.
         Try
-            Var1955_2002.Text = pegaHTML("http://api.vagalume.com.br/search.mus?apikey=YOUR_API_KEY&q=" & Uri.EscapeDataString(TXTPesquisa.Text))
+            txtResposta.Text = pegaHTML("http://api.vagalume.com.br/search.mus?apikey=YOUR_API_KEY&q=" & Uri.EscapeDataString(TXTPesquisa.Text))
             EXPRESOES()
             Try
                 Dim linha As String
                 ListResultados.Items.Clear()
 
-                Dim Arquivo As String
-                Arquivo = Var1955_2002.Text
-                Dim pedome As String
-                pedome = vbCrLf
-                Dim Car() As Char
-                Dim Caracter As Char
-                If pedome = String.Empty Then
-                    ReDim Car(0)
-                    Car(0) = " "c
-                Else
-                    Caracter = ""
-                    Car = String.Concat(Caracter, pedome.ToString).ToCharArray
-                End If
                 Dim conteudo() As String
                 ' The string argument converts to its first character, CR, so every piece after
                 ' the first keeps a leading LF.
-                conteudo = Arquivo.Split(pedome)
+                conteudo = txtResposta.Text.Split(vbCrLf)
                 ListResultados.Items.Clear()
 
                 For Each linha In conteudo
@@ -60,21 +47,19 @@ Public Class frmBusca
             Catch
 
             End Try
-            Dim Semficha As String
-            Semficha = "+"
             listMUSICAS.Items.Clear()
-            Dim ik As String
+            Dim resultado As String
             Dim qtdLinhas As Integer
             Dim IndiceTabela As Integer
             ' With no lines the count is -1 and the loop does not run.
             qtdLinhas = ListResultados.Items.Count - 1
             For IndiceTabela = 0 To qtdLinhas
-                ik = ListResultados.Items.Item(IndiceTabela)
+                resultado = ListResultados.Items.Item(IndiceTabela)
 
                 ' Only lines carrying the "+" title marker from EXPRESOES are listed, so any other
                 ' line containing "+" is listed too.
-                If InStr(ik.ToLower(), Semficha.ToLower()) Then
-                    listMUSICAS.Items.Add(ik)
+                If InStr(resultado.ToLower(), "+") Then
+                    listMUSICAS.Items.Add(resultado)
                     If listMUSICAS.Text <> "PESQUISA" Then listMUSICAS.Text = "PESQUISA"
                 End If
             Next
@@ -83,7 +68,7 @@ Public Class frmBusca
         End Try
     End Sub
 
-    Private Sub Var1955_2002_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Var1955_2002.TextChanged
+    Private Sub txtResposta_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtResposta.TextChanged
 
     End Sub
     ''' <summary>
@@ -93,14 +78,14 @@ Public Class frmBusca
     ''' split. Example: "title":"Song","band":"Band" becomes +Song - Band.
     ''' </summary>
     Sub EXPRESOES()
-        Var1955_2002.Text = Me.Var1955_2002.Text.Replace(string1.Text, "")
-        Var1955_2002.Text = Me.Var1955_2002.Text.Replace(string2.Text, "")
-        Var1955_2002.Text = Me.Var1955_2002.Text.Replace(string3.Text, "")
-        Var1955_2002.Text = Me.Var1955_2002.Text.Replace(string4.Text, vbCrLf)
-        Var1955_2002.Text = Me.Var1955_2002.Text.Replace("url:", "#http://m.vagalume.com.br")
-        Var1955_2002.Text = Me.Var1955_2002.Text.Replace("title:", "+")
-        Var1955_2002.Text = Me.Var1955_2002.Text.Replace(vbCrLf & "band:", " - ")
-        Var1955_2002.Text = Me.Var1955_2002.Text.Replace("]", "")
+        txtResposta.Text = Me.txtResposta.Text.Replace(string1.Text, "")
+        txtResposta.Text = Me.txtResposta.Text.Replace(string2.Text, "")
+        txtResposta.Text = Me.txtResposta.Text.Replace(string3.Text, "")
+        txtResposta.Text = Me.txtResposta.Text.Replace(string4.Text, vbCrLf)
+        txtResposta.Text = Me.txtResposta.Text.Replace("url:", "#http://m.vagalume.com.br")
+        txtResposta.Text = Me.txtResposta.Text.Replace("title:", "+")
+        txtResposta.Text = Me.txtResposta.Text.Replace(vbCrLf & "band:", " - ")
+        txtResposta.Text = Me.txtResposta.Text.Replace("]", "")
     End Sub
 
     Private Sub listMUSICAS_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles listMUSICAS.TextChanged
@@ -226,7 +211,7 @@ Public Class frmBusca
         End If
     End Sub
 
-    Private Sub PicPEsqUisa0(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles listboxManeger1.Click
+    Private Sub PicPesquisa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicPesquisa.Click
         pesq()
 
     End Sub
