@@ -1,6 +1,6 @@
 Public Class BibliaARA1
 
-    Private Sub BibliaARC_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub BibliaARA1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     End Sub
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
@@ -210,9 +210,6 @@ Public Class BibliaARA1
             FrmMonitor.CheckHinos.Checked = False
             FrmMonitor.CheckTema.Checked = False
 
-            Dim GVE As String
-            GVE = VERTextBox.Text
-
             ' Opacity is set to 0 and Timer1 is started before the new text is written, so the
             ' slide is hidden at the moment its text changes.
             If FrmMonitor.EfeitoTransição.Checked = True Then
@@ -225,7 +222,7 @@ Public Class BibliaARA1
             ' The reference is built from the typed book and chapter plus the verse of the current
             ' row. For example, Salmos, 23 and 1 give "Salmos 23:1", a line break, and then the
             ' verse text.
-            FrmMonitor.Slide.Sombra.Text = txtLivroBibliaNVI.Text & " " & capituloNVI.Text & ":" & GVE & vbNewLine & TEXTOTextBox.Text
+            FrmMonitor.Slide.Sombra.Text = txtLivroBibliaNVI.Text & " " & capituloNVI.Text & ":" & VERTextBox.Text & vbNewLine & TEXTOTextBox.Text
         Catch ex As Exception
             ' Any failure here shows a generic message. Steps that ran before the failure are not
             ' undone.
@@ -237,10 +234,9 @@ Public Class BibliaARA1
     End Sub
 
     ''' <summary>
-    ''' Despite its name, this handler is wired to KeyUp. Pressing Enter in the position box sends
-    ''' the row at that position to the monitor.
+    ''' Pressing Enter in the position box sends the row at that position to the monitor.
     ''' </summary>
-    Private Sub BindingNavigatorPositionItem_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BindingNavigatorPositionItem.KeyUp
+    Private Sub BindingNavigatorPositionItem_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BindingNavigatorPositionItem.KeyUp
         If e.KeyCode = Keys.Enter Then
             FrmMonitor.selecbiblia1()
         End If
@@ -273,7 +269,7 @@ Public Class BibliaARA1
     ''' KeyUp covers navigating the grid with the keyboard, so the monitor follows the arrow keys as
     ''' well.
     ''' </summary>
-    Private Sub nviKEYUP(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BIBLIA1DataGridView.KeyUp
+    Private Sub biblia1dataGridView_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BIBLIA1DataGridView.KeyUp
 
         FrmMonitor.selecbiblia1()
     End Sub

@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class BibliaNTLH
 
-    Private Sub BibliaARC_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub BibliaNTLH_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 
@@ -209,8 +209,6 @@ Public Class BibliaNTLH
             FrmMonitor.CheckBiblia.Checked = True
             FrmMonitor.CheckHinos.Checked = False
             FrmMonitor.CheckTema.Checked = False
-            Dim VERSESS As String
-            VERSESS = VERSETextBox.Text
             ' Opacity is set to 0 and Timer1 is started before the new text is assigned, so the
             ' verse starts hidden when the transition option is on.
             If FrmMonitor.EfeitoTransição.Checked = True Then
@@ -221,7 +219,7 @@ Public Class BibliaNTLH
             ' This builds the on-screen reference as "book chapter:verse" followed by a line break
             ' and the verse text. Example: book "Salmos", chapter "23" and verse "1" give "Salmos
             ' 23:1".
-            FrmMonitor.Slide.Sombra.Text = txtLivroBibliaNVI.Text & " " & capituloNVI.Text & ":" & VERSESS & vbCrLf & BIBLETEXTTextBox.Text
+            FrmMonitor.Slide.Sombra.Text = txtLivroBibliaNVI.Text & " " & capituloNVI.Text & ":" & VERSETextBox.Text & vbCrLf & BIBLETEXTTextBox.Text
         Catch ex As Exception
             ' Any failure in the steps above shows the same generic message. A failed step leaves
             ' the earlier steps already applied.
@@ -230,10 +228,9 @@ Public Class BibliaNTLH
     End Sub
 
     ''' <summary>
-    ''' Despite its name, this handler is bound to KeyUp, so it runs after the Enter key press has
-    ''' been handled.
+    ''' This handler is bound to KeyUp, so it runs after the Enter key press has been handled.
     ''' </summary>
-    Private Sub BindingNavigatorPositionItem_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BindingNavigatorPositionItem.KeyUp
+    Private Sub BindingNavigatorPositionItem_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BindingNavigatorPositionItem.KeyUp
         If e.KeyCode = Keys.Enter Then
             FrmMonitor.selecbiblia2()
         End If
@@ -266,7 +263,7 @@ Public Class BibliaNTLH
     ''' Arrow keys in the grid change the current row, and each key release sends the selection
     ''' again.
     ''' </summary>
-    Private Sub nviKEYUP(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BIBLIA1DataGridView.KeyUp
+    Private Sub biblia1dataGridView_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BIBLIA1DataGridView.KeyUp
         FrmMonitor.selecbiblia2()
     End Sub
     Private Sub cmbLivroBibliaNVI_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbLivroBibliaNVI.SelectedIndexChanged
@@ -426,8 +423,7 @@ Public Class BibliaNTLH
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' The row holds the translation tag, then the book name, then the chapter. The DGVBiblia
         ' columns must follow this order. The chapter text is not checked before it is added.
-        Dim aRow As String() = {"NTLH", txtLivroBibliaNVI.Text, capituloNVI.Text}
-        FrmMonitor.DGVBiblia.Rows.Add(aRow)
+        FrmMonitor.DGVBiblia.Rows.Add(New String() {"NTLH", txtLivroBibliaNVI.Text, capituloNVI.Text})
     End Sub
 
     Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click

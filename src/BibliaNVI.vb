@@ -321,7 +321,7 @@ Public Class BibliaNVI
     ''' Wired to KeyUp, so by the time Enter is released the navigator has already moved to the
     ''' typed position and selecbiblia sees the new row.
     ''' </summary>
-    Private Sub BindingNavigatorPositionItem_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BindingNavigatorPositionItem.KeyUp
+    Private Sub BindingNavigatorPositionItem_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BindingNavigatorPositionItem.KeyUp
         If e.KeyCode = Keys.Enter Then
 
             FrmMonitor.selecbiblia()
@@ -357,7 +357,7 @@ Public Class BibliaNVI
 
     End Sub
 
-    Private Sub nviKEYUP(sender As Object, e As KeyEventArgs) Handles BIBLIANVIDataGridView.KeyUp
+    Private Sub BIBLIANVIDataGridView_KeyUp(sender As Object, e As KeyEventArgs) Handles BIBLIANVIDataGridView.KeyUp
         FrmMonitor.selecbiblia()
 
     End Sub
@@ -609,9 +609,8 @@ Public Class BibliaNVI
         ' Queues a reference, not a verse: translation tag, book name and chapter, in the column
         ' order of FrmMonitor.DGVBiblia. The values are not checked, so an empty chapter is queued
         ' as is.
-        Dim values As String() = New String() {"NVI", (txtLivroBibliaNVI.Text), (capituloNVI.Text)}
         With FrmMonitor.DGVBiblia.Rows
-            .Add(values)
+            .Add(New String() {"NVI", txtLivroBibliaNVI.Text, capituloNVI.Text})
         End With
     End Sub
 

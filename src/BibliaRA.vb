@@ -291,7 +291,6 @@ Public Class BibliaRA
             FrmMonitor.CheckBiblia.Checked = True
             FrmMonitor.CheckHinos.Checked = False
             FrmMonitor.CheckTema.Checked = False
-            Dim livro As String = VERSETextBox.Text
             ' The slide is made fully transparent before its text is replaced. Timer1 and
             ' ProgressBar1 belong to FrmMonitor and are only started or set here.
             If FrmMonitor.EfeitoTransição.Checked = True Then
@@ -303,7 +302,7 @@ Public Class BibliaRA
 
             ' The heading reads book, space, chapter, colon, verse. For example, "Salmos", "23"
             ' and "1" give "Salmos 23:1", followed by a line break and the text.
-            FrmMonitor.Slide.Sombra.Text = txtLivroBibliaNVI.Text & " " & capituloNVI.Text & ":" & livro & vbCrLf & BIBLETEXTTextBox.Text
+            FrmMonitor.Slide.Sombra.Text = txtLivroBibliaNVI.Text & " " & capituloNVI.Text & ":" & VERSETextBox.Text & vbCrLf & BIBLETEXTTextBox.Text
         Catch ex As Exception
             ' Any failure while updating the monitor shows this one message, whatever the cause.
             MsgBox("erro")
@@ -311,10 +310,9 @@ Public Class BibliaRA
     End Sub
 
     ''' <summary>
-    ''' Wired to KeyUp despite its name. Only the Enter key in the position box sends the current
-    ''' row.
+    ''' Only the Enter key in the position box sends the current row.
     ''' </summary>
-    Private Sub BindingNavigatorPositionItem_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles BindingNavigatorPositionItem.KeyUp
+    Private Sub BindingNavigatorPositionItem_KeyUp(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles BindingNavigatorPositionItem.KeyUp
         If e.KeyCode = Keys.Enter Then
             FrmMonitor.selecbiblia3()
         End If
@@ -348,7 +346,7 @@ Public Class BibliaRA
     ''' Covers keyboard navigation in the grid, such as the arrow keys, which raises neither Click
     ''' nor MouseUp.
     ''' </summary>
-    Private Sub nviKEYUP(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles BIBLIA1DataGridView.KeyUp
+    Private Sub biblia1dataGridView_KeyUp(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles BIBLIA1DataGridView.KeyUp
         FrmMonitor.selecbiblia3()
     End Sub
 
@@ -597,9 +595,8 @@ Public Class BibliaRA
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         ' The value order must match DGVBiblia's column order: translation tag, book name,
         ' chapter.
-        Dim row As String() = New String() {"ARA", txtLivroBibliaNVI.Text, capituloNVI.Text}
         With FrmMonitor.DGVBiblia.Rows
-            .Add(row)
+            .Add(New String() {"ARA", txtLivroBibliaNVI.Text, capituloNVI.Text})
         End With
     End Sub
 
