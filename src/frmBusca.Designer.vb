@@ -30,11 +30,11 @@ Partial Class frmBusca
         Me.ListResultados = New System.Windows.Forms.ListBox()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.string1 = New System.Windows.Forms.TextBox()
+        Me.txtAspas = New System.Windows.Forms.TextBox()
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
-        Me.string2 = New System.Windows.Forms.TextBox()
-        Me.string3 = New System.Windows.Forms.TextBox()
-        Me.string4 = New System.Windows.Forms.TextBox()
+        Me.txtAbreChave = New System.Windows.Forms.TextBox()
+        Me.txtFechaChave = New System.Windows.Forms.TextBox()
+        Me.txtVirgula = New System.Windows.Forms.TextBox()
         Me.txtResposta = New System.Windows.Forms.TextBox()
         Me.txtMusica = New System.Windows.Forms.TextBox()
         Me.txtTitulo = New System.Windows.Forms.TextBox()
@@ -121,49 +121,49 @@ Partial Class frmBusca
         Me.Label1.Text = "Escreva o nome, cantor, ou um trecho do hino que deseja pesquisar e, logo em segu" & _
     "ida tecle 'Enter'" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Escolha o hino desejado e clique em 'OK'"
         '
-        'string1
+        'txtAspas
         '
-        Me.string1.BackColor = System.Drawing.Color.Red
-        Me.string1.Location = New System.Drawing.Point(220, 242)
-        Me.string1.Name = "string1"
-        Me.string1.Size = New System.Drawing.Size(22, 20)
-        Me.string1.TabIndex = 59
-        Me.string1.Text = """"
-        Me.string1.Visible = False
+        Me.txtAspas.BackColor = System.Drawing.Color.Red
+        Me.txtAspas.Location = New System.Drawing.Point(220, 242)
+        Me.txtAspas.Name = "txtAspas"
+        Me.txtAspas.Size = New System.Drawing.Size(22, 20)
+        Me.txtAspas.TabIndex = 59
+        Me.txtAspas.Text = """"
+        Me.txtAspas.Visible = False
         '
         'ToolTip1
         '
         Me.ToolTip1.ToolTipTitle = "Vagalume"
         '
-        'string2
+        'txtAbreChave
         '
-        Me.string2.BackColor = System.Drawing.Color.Blue
-        Me.string2.Location = New System.Drawing.Point(177, 242)
-        Me.string2.Name = "string2"
-        Me.string2.Size = New System.Drawing.Size(32, 20)
-        Me.string2.TabIndex = 63
-        Me.string2.Text = "{"
-        Me.string2.Visible = False
+        Me.txtAbreChave.BackColor = System.Drawing.Color.Blue
+        Me.txtAbreChave.Location = New System.Drawing.Point(177, 242)
+        Me.txtAbreChave.Name = "txtAbreChave"
+        Me.txtAbreChave.Size = New System.Drawing.Size(32, 20)
+        Me.txtAbreChave.TabIndex = 63
+        Me.txtAbreChave.Text = "{"
+        Me.txtAbreChave.Visible = False
         '
-        'string3
+        'txtFechaChave
         '
-        Me.string3.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.string3.Location = New System.Drawing.Point(215, 216)
-        Me.string3.Name = "string3"
-        Me.string3.Size = New System.Drawing.Size(17, 20)
-        Me.string3.TabIndex = 64
-        Me.string3.Text = "}"
-        Me.string3.Visible = False
+        Me.txtFechaChave.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.txtFechaChave.Location = New System.Drawing.Point(215, 216)
+        Me.txtFechaChave.Name = "txtFechaChave"
+        Me.txtFechaChave.Size = New System.Drawing.Size(17, 20)
+        Me.txtFechaChave.TabIndex = 64
+        Me.txtFechaChave.Text = "}"
+        Me.txtFechaChave.Visible = False
         '
-        'string4
+        'txtVirgula
         '
-        Me.string4.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.string4.Location = New System.Drawing.Point(179, 216)
-        Me.string4.Name = "string4"
-        Me.string4.Size = New System.Drawing.Size(30, 20)
-        Me.string4.TabIndex = 65
-        Me.string4.Text = ","
-        Me.string4.Visible = False
+        Me.txtVirgula.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.txtVirgula.Location = New System.Drawing.Point(179, 216)
+        Me.txtVirgula.Name = "txtVirgula"
+        Me.txtVirgula.Size = New System.Drawing.Size(30, 20)
+        Me.txtVirgula.TabIndex = 65
+        Me.txtVirgula.Text = ","
+        Me.txtVirgula.Visible = False
         '
         'txtResposta
         '
@@ -283,10 +283,10 @@ Partial Class frmBusca
         Me.Controls.Add(Me.PicPesquisa)
         Me.Controls.Add(Me.ListResultados)
         Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.string1)
-        Me.Controls.Add(Me.string2)
-        Me.Controls.Add(Me.string3)
-        Me.Controls.Add(Me.string4)
+        Me.Controls.Add(Me.txtAspas)
+        Me.Controls.Add(Me.txtAbreChave)
+        Me.Controls.Add(Me.txtFechaChave)
+        Me.Controls.Add(Me.txtVirgula)
         Me.Controls.Add(Me.txtResposta)
         Me.Controls.Add(Me.txtMusica)
         Me.Controls.Add(Me.txtTitulo)
@@ -317,10 +317,10 @@ Partial Class frmBusca
     Friend WithEvents PicPesquisa As System.Windows.Forms.PictureBox
     Friend WithEvents ListResultados As System.Windows.Forms.ListBox
     Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents string1 As System.Windows.Forms.TextBox
-    Friend WithEvents string2 As System.Windows.Forms.TextBox
-    Friend WithEvents string3 As System.Windows.Forms.TextBox
-    Friend WithEvents string4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAspas As System.Windows.Forms.TextBox
+    Friend WithEvents txtAbreChave As System.Windows.Forms.TextBox
+    Friend WithEvents txtFechaChave As System.Windows.Forms.TextBox
+    Friend WithEvents txtVirgula As System.Windows.Forms.TextBox
     Friend WithEvents txtResposta As System.Windows.Forms.TextBox
     Friend WithEvents txtMusica As System.Windows.Forms.TextBox
     Friend WithEvents txtTitulo As System.Windows.Forms.TextBox

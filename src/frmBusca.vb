@@ -72,16 +72,16 @@ Public Class frmBusca
 
     End Sub
     ''' <summary>
-    ''' Runs on the raw search response using the hidden boxes string1 to string4, which hold a
-    ''' double quote, "{", "}" and ",". Quotes and braces go first and commas become line breaks, so
-    ''' each field sits on its own line; "band:" can only be joined to the title line after that
-    ''' split. Example: "title":"Song","band":"Band" becomes +Song - Band.
+    ''' Runs on the raw search response using the hidden boxes txtAspas, txtAbreChave,
+    ''' txtFechaChave and txtVirgula, which hold a double quote, "{", "}" and ",". Quotes and braces
+    ''' go first and commas become line breaks, so each field sits on its own line; "band:" can only
+    ''' be joined to the title line after that split. Example: "title":"Song","band":"Band" becomes +Song - Band.
     ''' </summary>
     Sub EXPRESOES()
-        txtResposta.Text = Me.txtResposta.Text.Replace(string1.Text, "")
-        txtResposta.Text = Me.txtResposta.Text.Replace(string2.Text, "")
-        txtResposta.Text = Me.txtResposta.Text.Replace(string3.Text, "")
-        txtResposta.Text = Me.txtResposta.Text.Replace(string4.Text, vbCrLf)
+        txtResposta.Text = Me.txtResposta.Text.Replace(txtAspas.Text, "")
+        txtResposta.Text = Me.txtResposta.Text.Replace(txtAbreChave.Text, "")
+        txtResposta.Text = Me.txtResposta.Text.Replace(txtFechaChave.Text, "")
+        txtResposta.Text = Me.txtResposta.Text.Replace(txtVirgula.Text, vbCrLf)
         txtResposta.Text = Me.txtResposta.Text.Replace("url:", "#http://m.vagalume.com.br")
         txtResposta.Text = Me.txtResposta.Text.Replace("title:", "+")
         txtResposta.Text = Me.txtResposta.Text.Replace(vbCrLf & "band:", " - ")
@@ -117,7 +117,7 @@ Public Class frmBusca
         End Try
         txtMusica.Text = txtMusica.Text.Replace("\n", vbCrLf)
 
-        txtMusica.Text = txtMusica.Text.Replace(string1.Text, "")
+        txtMusica.Text = txtMusica.Text.Replace(txtAspas.Text, "")
         txtMusica.Text = txtMusica.Text.Replace("text:", "§")
         Dim s As String = txtMusica.Text
         Dim arrS() As String
