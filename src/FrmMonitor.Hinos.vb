@@ -125,12 +125,12 @@ Partial Public Class FrmMonitor
             ' "A*B" and gives stanzas "A" and "B". Any literal "*" in a hymn also splits a stanza.
             TxtMusica.Text = TxtMusica.Text.Replace(vbCrLf & vbCrLf, "*")
             listestrofes.Items.Clear()
-            Dim f As String
-            Dim wordsArray As String()
-            wordsArray = TxtMusica.Text.Split(New Char() {"*"})
+            Dim estrofe As String
+            Dim estrofes As String()
+            estrofes = TxtMusica.Text.Split(New Char() {"*"})
             listestrofes.Items.Clear()
-            For Each f In wordsArray
-                listestrofes.Items.Add(f)
+            For Each estrofe In estrofes
+                listestrofes.Items.Add(estrofe)
             Next
         Catch
 
