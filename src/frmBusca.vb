@@ -75,7 +75,8 @@ Public Class frmBusca
     ''' Runs on the raw search response using the hidden boxes txtAspas, txtAbreChave,
     ''' txtFechaChave and txtVirgula, which hold a double quote, "{", "}" and ",". Quotes and braces
     ''' go first and commas become line breaks, so each field sits on its own line; "band:" can only
-    ''' be joined to the title line after that split. Example: "title":"Song","band":"Band" becomes +Song - Band.
+    ''' be joined to the title line after that split. Example: "title":"Song","band":"Band" becomes
+    ''' +Song - Band.
     ''' </summary>
     Sub EXPRESOES()
         txtResposta.Text = Me.txtResposta.Text.Replace(txtAspas.Text, "")
